@@ -1,0 +1,49 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tabtxtgale As System.Windows.Forms.TabPage
+    Friend WithEvents Cboxfont As System.Windows.Forms.ComboBox
+    Friend WithEvents DlgOpen As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents DlgSave As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents menuOuvrir As System.Windows.Forms.MenuItem
+    Friend WithEvents menuSauv As System.Windows.Forms.MenuItem
+    Friend WithEvents menuEnv As System.Windows.Forms.MenuItem
+    Friend WithEvents menuApercu As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFen As System.Windows.Forms.MainMenu
+    Friend WithEvents Menufichier As System.Windows.Forms.MenuItem
+    Friend WithEvents cmdopen As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdEnv As System.Windows.Forms.Button
+    Friend WithEvents cmdAper As System.Windows.Forms.Button
+    Friend WithEvents MenuQuit As System.Windows.Forms.MenuItem
+    Friend WithEvents Menunew As System.Windows.Forms.MenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtnum As System.Windows.Forms.TextBox
+    Friend WithEvents choix1 As System.Windows.Forms.RadioButton
+    Friend WithEvents choix2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Menulink As System.Windows.Forms.MenuItem
+    Friend WithEvents cmdlink As System.Windows.Forms.Button
+    Friend WithEvents cmdnew As System.Windows.Forms.Button
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents menuManuel As System.Windows.Forms.MenuItem
+    Friend WithEvents Tooltip As System.Windows.Forms.ToolTip
+    Friend WithEvents lblnum As System.Windows.Forms.Label
+    Friend WithEvents lblcollog As System.Windows.Forms.Label
+    Friend WithEvents lblcolpos As System.Windows.Forms.Label
+    Friend WithEvents picFont As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents txtmylog As System.Windows.Forms.TextBox
+    Friend WithEvents Statut As System.Windows.Forms.StatusBarPanel
+    Public WithEvents Statutbar As System.Windows.Forms.StatusBar
+    Friend WithEvents lblPolice As System.Windows.Forms.Label
+    Friend WithEvents lblaffLogin As System.Windows.Forms.Label
+    Friend WithEvents menuCreation As System.Windows.Forms.MenuItem
+    Friend WithEvents lblcolpts As System.Windows.Forms.Label
+    Friend WithEvents menulangue As System.Windows.Forms.MenuItem
+End Class
