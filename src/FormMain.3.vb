@@ -255,7 +255,7 @@ Partial Public Class FormMain
                     picImg.Image = Nothing
                 Else
                     On Error GoTo errloadimg
-                    picImg.Image = Image.FromFile(Application.StartupPath & "\tmp.jpg")
+                    picImg.Image = Image.FromFile(Application.StartupPath & "/tmp.jpg")
                     ChangeScroll(picImg.Image.Width, picImg.Image.Height)
                     Statut.Text = ""
                 End If
@@ -368,7 +368,7 @@ errloadimg:
         ' Preview files are numbered from 1, so file i + 1 belongs to list item i. The order of
         ' the list above must match the numbering.
         For i As Integer = 0 To 9
-            ImgPolice(i) = Image.FromFile(Application.StartupPath & "\imgfont\" & i + 1 & ".jpg")
+            ImgPolice(i) = Image.FromFile(Application.StartupPath & "/imgfont/" & i + 1 & ".jpg")
         Next i
     End Sub
 
@@ -416,7 +416,7 @@ errloadimg:
                 ' The error handler is set after GetImage, so a failed download shows up here as a
                 ' missing file.
                 On Error GoTo errchargeur
-                picImg.Image = Image.FromFile(Application.StartupPath & "\tmp.jpg")
+                picImg.Image = Image.FromFile(Application.StartupPath & "/tmp.jpg")
 
                 ' Images over 621 by 151 are rejected and the picture is cleared.
                 If picImg.Image.Width > 621 Or picImg.Image.Height > 151 Then
