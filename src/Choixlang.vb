@@ -31,11 +31,12 @@ Public Class Choixlang
             If Mid(files(i), files(i).Length - 3, 4) = ".ini" Then
                 nom = files(i).Length - 4
                 While nom >= 0
-                    If files(i)(nom) = "\" Then Exit While
+                    If files(i)(nom) = "\" Or files(i)(nom) = "/" Then Exit While
                     nom -= 1
                 End While
                 ' For "C:\lang\fr.ini" (length 14, backslash at index 7) this is Mid(f, 9, 2) =
-                ' "fr", the name without folder or extension.
+                ' "fr", the name without folder or extension. Mono joins the folder with "/", so
+                ' either separator ends the name.
                 Cbxlang.Items.Add(Mid(files(i), nom + 2, (files(i).Length - nom) - 5))
             End If
         Next

@@ -18,6 +18,8 @@ Partial Public Class FormMain
         txtlogY.Text = 11
         txtposY.Text = 36
         txtptsY.Text = 63
+        ' Mono stacks the picture's window over the labels that stand on it, so they are raised.
+        lbllogin.BringToFront() : lblposition.BringToFront() : lblpoints.BringToFront()
 
         ChargerPolice()
 

@@ -2,13 +2,6 @@ Imports Microsoft.VisualBasic
 Imports System.text
 Module ModINI
     'Module lire, écrire dans un fichier .ini
-    Private Declare Ansi Function GetPrivateProfileString Lib "kernel32" Alias _
-    "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName _
-    As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, _
-    ByVal nSize As Int32, ByVal lpFileName As String) As Int32
-    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias _
-    "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName _
-    As String, ByVal lpString As String, ByVal lpFileName As String) As Long
     ''' <summary>
     ''' This is the buffer size in characters. The API truncates longer values to fit.
     ''' </summary>
