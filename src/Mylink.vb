@@ -24,6 +24,8 @@ Partial Public Class Mylink
 
     Public Sub Setlink(ByVal s As String)
         txtlink.Text = s
+        ' Copy takes the selection, which a new text leaves empty.
+        txtlink.SelectAll()
         txtlink.Copy()
     End Sub
 

@@ -4,6 +4,7 @@ Imports System.Reflection
 ' collection, which runs its tests one after the other.
 <CollectionDefinition("Forms")>
 Public Class FormsCollection
+    Implements ICollectionFixture(Of BannerSite)
 End Class
 
 ' Opens the main window as the program does, and puts back Option.ini and closes every window
@@ -28,6 +29,10 @@ Public MustInherit Class FormTest
             frm.Dispose()
         Next
         File.WriteAllText(OptionIni, savedOptions)
+        CleanUp()
+    End Sub
+
+    Protected Overridable Sub CleanUp()
     End Sub
 
     ' Runs action; the first modal dialog that it opens is handed to answer, as a user would meet it.
