@@ -330,6 +330,9 @@ errloadimg:
     Private Sub ChangePosTop(ByRef lbl As System.Windows.Forms.Label, ByRef txt As System.Windows.Forms.TextBox, ByRef hsr As System.Windows.Forms.ScrollBar)
         If txt.Text = "" Then
         Else
+            ' A value past the bar's maximum, which the bar would refuse, leaves both unmoved.
+            If CDbl(txt.Text) > hsr.Maximum Then Exit Sub
+
             lbl.Top = picImg.Top + CDbl(txt.Text)
             hsr.Value = CInt(txt.Text)
         End If
@@ -497,11 +500,13 @@ errgrande:
             ' No DTD or external entity is fetched while parsing.
             lecteur.XmlResolver = Nothing
 
+            ' An empty element leaves the reader on the line break and indent after it, which
+            ' String.Trim removes (VB's Trim keeps line breaks).
             If lire(lecteur, "image") = True Then GoTo err
-            txtUrl.Text = lecteur.Value
+            txtUrl.Text = lecteur.Value.Trim()
 
             If lire(lecteur, "numeroId") = True Then GoTo err
-            txtnum.Text = Trim(lecteur.Value)
+            txtnum.Text = lecteur.Value.Trim()
             ' Only a non-empty ID switches to ID mode. Otherwise the radio choice stays as it was.
             If txtnum.Text <> "" Then
                 choix2.Checked = True

@@ -2,6 +2,12 @@
 Public Class FormTests
     Inherits FormTest
 
+    Private ReadOnly site As BannerSite
+
+    Public Sub New(ByVal site As BannerSite)
+        Me.site = site
+    End Sub
+
     <Fact>
     Public Sub StartLaysOutTheWindowInTheLanguageAndWithTheLoginOfOptionIni()
         EcrireINI("general", "Login", "Arthur", OptionIni)
@@ -69,10 +75,11 @@ Public Class FormTests
         Assert.Equal(New Point(f.picImg.Left + 207, f.picImg.Top + 35), lbl.Location)
 
         Dim button As Button = CType(page.Controls(colour), Button)
-        Answering(Sub(dialog)
+        Answering(AddressOf button.PerformClick,
+                  Sub(dialog)
                       f.color.Color = Color.FromArgb(255, 128, 0)
                       Press(dialog, "OK")
-                  End Sub, AddressOf button.PerformClick)
+                  End Sub)
         Assert.Equal(Color.FromArgb(255, 128, 0).ToArgb(), lbl.ForeColor.ToArgb())
         Assert.Equal(lbl.ForeColor, button.BackColor)
     End Sub
@@ -103,13 +110,22 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub APositionPastItsScrollBarLeavesTheLabelWhereItIs()
+        Dim f As FormMain = Open()
+        Dim place As Point = f.lbllogin.Location
+        f.txtlogX.Text = "700"
+        f.txtlogY.Text = "151"
+        Assert.Equal(place, f.lbllogin.Location)
+        Assert.Equal({10, 11}, {f.HsrLogX.Value, f.HsrLogY.Value})
+    End Sub
+
+    <Fact>
     Public Sub NewPutsEverythingBackToTheDefaults()
         Dim f As FormMain = Open()
         f.txtlogX.Text = "300"
-        f.txtptsY.Text = "90"
-        f.txtUrl.Text = "http://images.example/x.jpg"
+        f.txtUrl.Text = Path.Combine(site.Folder, "pics", "small.jpg")
+        f.cmdRafraichir.PerformClick()
         f.txtnum.Text = "12"
-        f.picImg.Image = New Bitmap(20, 20)
         f.cmdnew.PerformClick()
         Assert.Equal({"10", "11", "10", "36", "10", "63"}, {f.txtlogX.Text, f.txtlogY.Text, f.txtposX.Text, f.txtposY.Text, f.txtptsX.Text, f.txtptsY.Text})
         Assert.Null(f.picImg.Image)

@@ -1,3 +1,4 @@
+Imports System.Collections.Generic
 Imports System.Reflection
 
 ' Mono's Windows Forms wants its forms on one thread, so every test that opens one is in this
@@ -35,23 +36,22 @@ Public MustInherit Class FormTest
     Protected Overridable Sub CleanUp()
     End Sub
 
-    ' Runs action; the first modal dialog that it opens is handed to answer, as a user would meet it.
-    Protected Shared Sub Answering(ByVal answer As Action(Of Form), ByVal action As Action)
-        Dim seen As Boolean = False
+    ' Runs action, handing each modal dialog that it opens to the next answer, as a user meets them.
+    Protected Shared Sub Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
+        Dim answered As New List(Of Form)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(frm) frm.Modal)
-                If dialog IsNot Nothing AndAlso Not seen Then
-                    seen = True
-                    timer.Stop()
-                    answer(dialog)
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(frm) frm.Modal AndAlso Not answered.Contains(frm))
+                If dialog IsNot Nothing AndAlso answered.Count < answers.Length Then
+                    answered.Add(dialog)
+                    answers(answered.Count - 1)(dialog)
                 End If
             End Sub
         timer.Start()
         action()
         timer.Dispose()
-        Assert.True(seen, "no dialog opened")
+        Assert.Equal(answers.Length, answered.Count)
     End Sub
 
     Protected Shared Function Find(Of T As Control)(ByVal parent As Control, Optional ByVal text As String = Nothing) As T

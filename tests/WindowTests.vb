@@ -31,7 +31,7 @@ Public Class WindowTests
     Public Sub PreviewAsksTheNicknameAndOpensTheBannerLink()
         Dim f As FormMain = Open()
         f.txtnum.Text = "3"
-        Answering(Sub(box) Reply(box, "Merlin"), AddressOf f.cmdAper.PerformClick)
+        Answering(AddressOf f.cmdAper.PerformClick, Sub(box) Reply(box, "Merlin"))
         Assert.Equal("http://banners.example/l.php?l=Merlin&i=3&c=000&c2=000&c3=000&x=10&y=27&x2=10&y2=52&x3=10&y3=79&p=1", Web())
         Assert.False(f.Enabled)
     End Sub
@@ -45,7 +45,7 @@ Public Class WindowTests
         f.lbllogin.ForeColor = Color.FromArgb(255, 128, 64)
         f.lblpoints.ForeColor = Color.FromArgb(18, 52, 86)
         f.Cboxfont.SelectedIndex = 9
-        Answering(Sub(box) Reply(box, "Arthur"), AddressOf f.cmdlink.PerformClick)
+        Answering(AddressOf f.cmdlink.PerformClick, Sub(box) Reply(box, "Arthur"))
         Dim link As String = "http://banners.example/l.php?l=Arthur&i=42&c=F84&c2=000&c3=135&x=10&y=27&x2=25&y2=52&x3=10&y3=116&p=10"
         Dim window As Mylink = Application.OpenForms.OfType(Of Mylink).Single()
         Assert.Equal(link, window.txtlink.Text)
@@ -61,7 +61,7 @@ Public Class WindowTests
     Public Sub CancellingTheNicknameOpensNothing()
         Dim f As FormMain = Open()
         f.txtnum.Text = "3"
-        Answering(Sub(box) Press(box, "Cancel"), AddressOf f.cmdlink.PerformClick)
+        Answering(AddressOf f.cmdlink.PerformClick, Sub(box) Press(box, "Cancel"))
         Assert.Equal(1, Application.OpenForms.Count)
         Assert.True(f.Enabled)
     End Sub
@@ -78,11 +78,12 @@ Public Class WindowTests
     Public Sub AboutShowsTheTextTheSitesAndTheVersion()
         Dim f As FormMain = Open()
         Dim caption As String = "", text As String = ""
-        Answering(Sub(box)
+        Answering(AddressOf f.MenuItem1.PerformClick,
+                  Sub(box)
                       caption = box.Text
                       text = MessageOf(box)
                       Press(box, "OK")
-                  End Sub, AddressOf f.MenuItem1.PerformClick)
+                  End Sub)
         Assert.Equal("Sign'O'Matic version 1.2c", caption)
         Assert.StartsWith("Sign'O'Matic crée la bannière de votre signature de forum." & vbCrLf & "Placez", text)
         Assert.Contains("http://banners.example/sign.php", text)
