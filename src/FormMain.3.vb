@@ -250,7 +250,7 @@ Partial Public Class FormMain
                 ' A second line starting with "<b" is taken as a text reply from the server
                 ' instead of image data, so the ID is reported as failed and the picture is
                 ' cleared.
-                If chaine.Chars(0) = "<" And chaine.Chars(1) = "b" Then
+                If Mid(chaine, 1, 2) = "<b" Then
                     On Error GoTo errloadimg
                     suppfile()
                     Statut.Text = lang.IDfaile

@@ -7,7 +7,7 @@ Public Class BannerSite
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Folder, "pics"))
-        Picture("3.jpg", 400, 60)
+        File.Copy(Path.Combine(Application.StartupPath, "banners", "1.jpg"), Path.Combine(Folder, "1.jpg"))
         Picture("pics/small.jpg", 300, 50)
         Picture("big.jpg", 640, 60)
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -79,11 +79,11 @@ Public Class BackgroundTests
     <Fact>
     Public Sub ABannerIdShowsItsBannerFromTheServer()
         Dim f As FormMain = Open()
-        f.txtnum.Text = "3"
+        f.txtnum.Text = "1"
         f.choix2.Checked = True
         f.cmdRafraichir.PerformClick()
-        Assert.Equal(New Size(400, 60), f.picImg.Image.Size)
-        Assert.Equal({400, 60}, {f.HsrLogX.Maximum, f.HsrLogY.Maximum})
+        Assert.Equal(New Size(468, 60), f.picImg.Image.Size)
+        Assert.Equal({468, 60}, {f.HsrLogX.Maximum, f.HsrLogY.Maximum})
     End Sub
 
     <Fact>

@@ -55,7 +55,7 @@ Public Class FileTests
     <Fact>
     Public Sub OpenBringsBackTheBannerIdItsPictureAndTheLabels()
         Dim f As FormMain = Open()
-        f.txtnum.Text = "3"
+        f.txtnum.Text = "1"
         Design(f)
         Save(f)
         f.cmdnew.PerformClick()
@@ -63,10 +63,10 @@ Public Class FileTests
 
         OpenFile(f)
         Assert.Equal("Fichier chargé.", f.Statut.Text)
-        Assert.Equal("3", f.txtnum.Text)
+        Assert.Equal("1", f.txtnum.Text)
         Assert.Equal("", f.txtUrl.Text)
         Assert.True(f.choix2.Checked)
-        Assert.Equal(New Size(400, 60), f.picImg.Image.Size)
+        Assert.Equal(New Size(468, 60), f.picImg.Image.Size)
         Assert.Equal("Deng Thick", f.Cboxfont.Text)
         Assert.Equal(New Point(f.picImg.Left + 200, f.picImg.Top + 24), f.lblposition.Location)
         Assert.Equal(New Point(f.picImg.Left + 300, f.picImg.Top + 40), f.lblpoints.Location)
