@@ -2,12 +2,17 @@
 Public Class SettingsTests
     Inherits FormTest
 
+    ' Opens the language dialog from the menu, as loaded and shown to the user.
+    Private Shared Function OpenLanguages(ByVal f As FormMain) As Choixlang
+        f.menulangue.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of Choixlang).Single()
+    End Function
+
     <Fact>
     Public Sub TheLanguageDialogListsTheLanguagesAndTurnsTheWindowToTheChosenOne()
         Dim f As FormMain = Open()
-        f.menulangue.PerformClick()
-        Dim dialog As Choixlang = Application.OpenForms.OfType(Of Choixlang).Single()
-        Application.DoEvents()
+        Dim dialog As Choixlang = OpenLanguages(f)
         Assert.False(f.Enabled)
         Assert.Equal({"English", "Francais"}, dialog.Cbxlang.Items.Cast(Of String).OrderBy(Function(s) s))
         Assert.Equal("Francais", dialog.Cbxlang.SelectedItem)
@@ -27,9 +32,7 @@ Public Class SettingsTests
     Public Sub ClosingTheWindowKeepsTheLanguageAndLoginForTheNextStart()
         Dim f As FormMain = Open()
         f.txtmylog.Text = "Lancelot"
-        f.menulangue.PerformClick()
-        Dim dialog As Choixlang = Application.OpenForms.OfType(Of Choixlang).Single()
-        Application.DoEvents()
+        Dim dialog As Choixlang = OpenLanguages(f)
         dialog.Cbxlang.SelectedItem = "English"
         dialog.cmdvalide.PerformClick()
         f.Close()
