@@ -11,6 +11,7 @@ Namespace AxSHDocVw
         Public Property OcxState As AxHost.State
 
         Public Sub Navigate(ByVal URL As String)
+            UseMnemonic = False
             Text = URL
         End Sub
 
