@@ -19,7 +19,6 @@ Module Kernel32
         If index >= 0 Then
             value = lines(index).Substring(lines(index).IndexOf("="c) + 1).Trim()
         End If
-        If value Is Nothing Then value = ""
         If value.Length > nSize - 1 Then value = value.Substring(0, Math.Max(nSize - 1, 0))
         lpReturnedString.Length = 0
         lpReturnedString.Append(value)
