@@ -26,7 +26,7 @@ Partial Public Class FormMain
         ' Needs the list filled by ChargerPolice first.
         Cboxfont.SelectedIndex = 0
 
-        DlgSave.FileName = Application.ExecutablePath & "\myXml"
+        DlgSave.FileName = Application.StartupPath & "\myXml"
         file = ""
 
         Statut.Text = lang.hello
@@ -239,6 +239,8 @@ Partial Public Class FormMain
             Else
                 Statut.Text = lang.cherchefile
                 GetImage("http://images.example/l.php?i=" & txtnum.Text)
+                ' A failed download leaves no tmp.jpg, which is reported as an unknown ID.
+                On Error GoTo errloadimg
                 lecteur = New System.IO.StreamReader(Application.StartupPath & "\tmp.jpg")
 
                 ' Only the second line of the downloaded file is kept for the check below.
@@ -316,9 +318,8 @@ errloadimg:
     Private Sub ChangePosLeft(ByRef lbl As System.Windows.Forms.Label, ByRef txt As System.Windows.Forms.TextBox, ByRef hsr As System.Windows.Forms.ScrollBar)
         If txt.Text = "" Then
         Else
-            ' A value past the bar's maximum, counted from the picture's left edge, leaves both
-            ' the label and the bar unmoved.
-            If (picImg.Left + CDbl(txt.Text) > hsr.Maximum) Then
+            ' A value past the bar's maximum leaves both the label and the bar unmoved.
+            If (CDbl(txt.Text) > hsr.Maximum) Then
                 Exit Sub
             End If
 
@@ -458,6 +459,8 @@ errchargeur:
         Statut.Text = "Image innexistante"
         Exit Sub
 errgrande:
+        ' Disposing lets go of the file that Image.FromFile keeps open.
+        picImg.Image.Dispose()
         picImg.Image = Nothing
         Statut.Text = "Image trop grande"
     End Sub
@@ -473,6 +476,7 @@ errgrande:
             objWebClient.DownloadFile(adresse, Application.StartupPath & "\tmp.jpg")
             objWebClient.Dispose()
         Catch ex As Exception
+            objWebClient.Dispose()
         End Try
     End Sub
 
@@ -499,6 +503,8 @@ errgrande:
             lecteur = New Xml.XmlTextReader(DlgOpen.FileName)
             ' No DTD or external entity is fetched while parsing.
             lecteur.XmlResolver = Nothing
+            ' A bad colour or broken XML throws, which also counts as a bad file.
+            On Error GoTo err
 
             ' An empty element leaves the reader on the line break and indent after it, which
             ' String.Trim removes (VB's Trim keeps line breaks).
@@ -567,6 +573,7 @@ errgrande:
         Exit Sub
 ' Values read before the failing tag stay applied.
 err:
+        lecteur.Close()
         MsgBox(lang.badfile, MsgBoxStyle.Critical)
     End Sub
 

@@ -34,8 +34,8 @@ Partial Public Class FormMain
                 .WriteStartElement("banniere")
                 .WriteElementString("image", txtUrl.Text)
                 .WriteElementString("numeroId", txtnum.Text)
-                ' A font must be selected, because index -1 throws here.
-                .WriteElementString("police", Cboxfont.Items.Item(Cboxfont.SelectedIndex))
+                ' The name in the box, which the user may also have typed.
+                .WriteElementString("police", Cboxfont.Text)
 
 
                 .WriteStartElement("login")
@@ -124,10 +124,10 @@ Partial Public Class FormMain
     End Sub
 
     ''' <summary>
-    ''' End stops the process at once, so FormMain_Closed does not run and Option.ini is not written
-    ''' on this path.
+    ''' Closing first runs FormMain_Closed, which writes Option.ini; End then stops the process.
     ''' </summary>
     Private Sub MenuQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuQuit.Click
+        Me.Close()
         End
     End Sub
 
@@ -145,7 +145,7 @@ Partial Public Class FormMain
         txtptsY.Text = 63
 
         Statut.Text = lang.newfile
-        DlgSave.FileName = Application.ExecutablePath & "\myXml"
+        DlgSave.FileName = Application.StartupPath & "\myXml"
         file = ""
 
         ' Errors from here to the end of the method are ignored, so clearing a form with no image
@@ -247,7 +247,8 @@ Partial Public Class FormMain
         numID = txtnum.Text
 
 
-        retour = "http://banners.example/l.php?l=" & Pseudo & "&i=" & numID & "&c=" & mlogF & "&c2=" & mposF & "&c3=" & mptsF & "&x=" & mlogX & "&y=" & mlogY & "&x2=" & mposX & "&y2=" & mposY & "&x3=" & mptsX & "&y3=" & mptsY & "&p=" & examp
+        ' The nickname is escaped, so a space or "&" in it cannot break the link.
+        retour = "http://banners.example/l.php?l=" & Uri.EscapeDataString(Pseudo) & "&i=" & numID & "&c=" & mlogF & "&c2=" & mposF & "&c3=" & mptsF & "&x=" & mlogX & "&y=" & mlogY & "&x2=" & mposX & "&y2=" & mposY & "&x3=" & mptsX & "&y3=" & mptsY & "&p=" & examp
 
         Return retour
     End Function

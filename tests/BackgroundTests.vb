@@ -101,4 +101,25 @@ Public Class BackgroundTests
         Assert.Equal("Cet ID de bannière est inconnu.", f.Statut.Text)
     End Sub
 
+    <Fact>
+    Public Sub AnIdWhoseDownloadFailsClearsThePicture()
+        Dim f As FormMain = Open()
+        f.txtnum.Text = "1"
+        f.choix2.Checked = True
+        f.picImg.Image = New Bitmap(10, 10)
+        ' The banner server cannot be reached: the proxy points at a port that nothing listens on.
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port)
+        probe.Stop()
+        Try
+            f.cmdRafraichir.PerformClick()
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.Null(f.picImg.Image)
+        Assert.Equal("Cet ID de bannière est inconnu.", f.Statut.Text)
+    End Sub
+
 End Class

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Xml.Linq
 
 ' Jobs 9 and 10: saving and opening a .som file.
@@ -93,7 +94,8 @@ Public Class FileTests
 
     <Theory>
     <InlineData("<banniere><image/><numeroId/><police>Firestarter</police><login><x>5</x></login></banniere>")>
-    <InlineData("<banniere><image/><numeroId/><police>Comic Sans</police></banniere>")>
+    <InlineData("<banniere><image></image><numeroId></numeroId><police>Comic Sans</police></banniere>")>
+    <InlineData("<banniere><image></image><numeroId></numeroId><police>Firestarter</police><login> <x>5</x> <y>5</y> <color>red</color></login></banniere>")>
     Public Sub ABrokenFileGivesTheBadFileMessage(ByVal xml As String)
         File.WriteAllText(som, xml)
         Dim f As FormMain = Open()
@@ -105,6 +107,20 @@ Public Class FileTests
                       Press(box, "OK")
                   End Sub)
         Assert.Equal("Ce fichier Sign'O'Matic est illisible ou abîmé.", text)
+        ' The program has let go of the file, so it can be written again.
+        File.WriteAllText(som, "")
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesAFontNameTypedInTheBox()
+        Dim f As FormMain = Open()
+        ' Typing into the box's own text box leaves no font selected.
+        Dim box As TextBox = DirectCast(GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.Cboxfont), TextBox)
+        Raise(box, "OnKeyPress", New KeyPressEventArgs("C"c))
+        box.Text = "Comic Sans"
+        Save(f)
+        Assert.Equal(-1, f.Cboxfont.SelectedIndex)
+        Assert.Equal("Comic Sans", XDocument.Load(som).Root.Element("police").Value)
     End Sub
 
 End Class

@@ -45,8 +45,8 @@ Public Class WindowTests
         f.lbllogin.ForeColor = Color.FromArgb(255, 128, 64)
         f.lblpoints.ForeColor = Color.FromArgb(18, 52, 86)
         f.Cboxfont.SelectedIndex = 9
-        Answering(AddressOf f.cmdlink.PerformClick, Sub(box) Reply(box, "Arthur"))
-        Dim link As String = "http://banners.example/l.php?l=Arthur&i=42&c=F84&c2=000&c3=135&x=10&y=27&x2=25&y2=52&x3=10&y3=116&p=10"
+        Answering(AddressOf f.cmdlink.PerformClick, Sub(box) Reply(box, "Arthur & Co"))
+        Dim link As String = "http://banners.example/l.php?l=Arthur%20%26%20Co&i=42&c=F84&c2=000&c3=135&x=10&y=27&x2=25&y2=52&x3=10&y3=116&p=10"
         Dim window As Mylink = Application.OpenForms.OfType(Of Mylink).Single()
         Assert.Equal(link, window.txtlink.Text)
         Assert.Equal(link, Clipboard.GetText())
