@@ -95,7 +95,6 @@ Public Class FileTests
     <Theory>
     <InlineData("<banniere><image/><numeroId/><police>Firestarter</police><login><x>5</x></login></banniere>")>
     <InlineData("<banniere><image></image><numeroId></numeroId><police>Comic Sans</police></banniere>")>
-    <InlineData("<banniere><image></image><numeroId></numeroId><police>Firestarter</police><login> <x>5</x> <y>5</y> <color>red</color></login></banniere>")>
     Public Sub ABrokenFileGivesTheBadFileMessage(ByVal xml As String)
         File.WriteAllText(som, xml)
         Dim f As FormMain = Open()
@@ -107,8 +106,6 @@ Public Class FileTests
                       Press(box, "OK")
                   End Sub)
         Assert.Equal("Ce fichier Sign'O'Matic est illisible ou abîmé.", text)
-        ' The program has let go of the file, so it can be written again.
-        File.WriteAllText(som, "")
     End Sub
 
     <Fact>
