@@ -239,7 +239,8 @@ Partial Public Class FormMain
             Else
                 Statut.Text = lang.cherchefile
                 GetImage("http://images.example/l.php?i=" & txtnum.Text)
-                ' A failed download leaves no tmp.jpg, which is reported as an unknown ID.
+                ' From here on an error, such as the missing tmp.jpg of a failed download or an image
+                ' that does not load, is reported as an unknown ID.
                 On Error GoTo errloadimg
                 lecteur = New System.IO.StreamReader(Application.StartupPath & "\tmp.jpg")
 
@@ -253,12 +254,10 @@ Partial Public Class FormMain
                 ' instead of image data, so the ID is reported as failed and the picture is
                 ' cleared.
                 If Mid(chaine, 1, 2) = "<b" Then
-                    On Error GoTo errloadimg
                     suppfile()
                     Statut.Text = lang.IDfaile
                     picImg.Image = Nothing
                 Else
-                    On Error GoTo errloadimg
                     picImg.Image = Image.FromFile(Application.StartupPath & "/tmp.jpg")
                     ChangeScroll(picImg.Image.Width, picImg.Image.Height)
                     Statut.Text = ""
@@ -474,8 +473,8 @@ errgrande:
 
             ' Download errors are swallowed. The caller finds out when loading tmp.jpg fails.
             objWebClient.DownloadFile(adresse, Application.StartupPath & "\tmp.jpg")
-            objWebClient.Dispose()
         Catch ex As Exception
+        Finally
             objWebClient.Dispose()
         End Try
     End Sub

@@ -10,13 +10,18 @@ Public Class BannerSite
         File.Copy(Path.Combine(Application.StartupPath, "banners", "1.jpg"), Path.Combine(Folder, "1.jpg"))
         Picture("pics/small.jpg", 300, 50)
         Picture("big.jpg", 640, 60)
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
+        Dim port As Integer = FreePort()
         Call New BannerServer(Folder).Start(port)
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
     End Sub
+
+    ' A port of this machine that nothing listens on.
+    Public Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     Private Sub Picture(ByVal name As String, ByVal width As Integer, ByVal height As Integer)
         Using bmp As New Bitmap(width, height), g As Graphics = Graphics.FromImage(bmp)
@@ -109,10 +114,7 @@ Public Class BackgroundTests
         f.picImg.Image = New Bitmap(10, 10)
         ' The banner server cannot be reached: the proxy points at a port that nothing listens on.
         Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port)
-        probe.Stop()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & BannerSite.FreePort())
         Try
             f.cmdRafraichir.PerformClick()
         Finally
