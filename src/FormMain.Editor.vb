@@ -6,7 +6,7 @@ Partial Public Class FormMain
     Dim lang As Lang
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The language file name comes from the "lang" entry of Option.ini, plus ".ini".
         lang = New Lang(LireINI("general", "lang", Application.StartupPath & "\Option.ini") & ".ini")
         lang.ChargeMainFrom(Me)

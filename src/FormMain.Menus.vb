@@ -98,9 +98,9 @@ Partial Public Class FormMain
         Dim vue As New frmWeb
         vue.Show()
 
-        Dim ilm As String = makeLink()
+        Dim lien As String = makeLink()
 
-        vue.setPage((ilm))
+        vue.setPage((lien))
 
         vue.Setpapa(Me)
         Me.Enabled = False
@@ -172,15 +172,15 @@ Partial Public Class FormMain
         Pseudo = reponse
 
         Dim vue As Mylink
-        Dim ilm As String
-        ilm = makeLink()
+        Dim lien As String
+        lien = makeLink()
 
         vue = New Mylink
         vue.Show()
         vue.Setpapa(Me)
         vue.settext(lang)
 
-        vue.Setlink(ilm)
+        vue.Setlink(lien)
         Me.Enabled = False
         Statut.Text = ""
     End Sub
@@ -208,7 +208,7 @@ Partial Public Class FormMain
         Dim mposF As String
         Dim mptsF As String
         Dim numID As Integer
-        Dim examp As Integer
+        Dim numPolice As Integer
 
         Dim retour As String
 
@@ -239,8 +239,8 @@ Partial Public Class FormMain
 
         ' The link's font number starts at 1, so the first font is p=1. With no font selected it
         ' becomes 0.
-        examp = Cboxfont.SelectedIndex
-        examp = examp + 1
+        numPolice = Cboxfont.SelectedIndex
+        numPolice = numPolice + 1
 
         ' Only digits can be typed, but a value above Integer.MaxValue throws. Leading zeros are
         ' dropped from the link.
@@ -248,7 +248,7 @@ Partial Public Class FormMain
 
 
         ' The nickname is escaped, so a space or "&" in it cannot break the link.
-        retour = "http://banners.example/l.php?l=" & Uri.EscapeDataString(Pseudo) & "&i=" & numID & "&c=" & mlogF & "&c2=" & mposF & "&c3=" & mptsF & "&x=" & mlogX & "&y=" & mlogY & "&x2=" & mposX & "&y2=" & mposY & "&x3=" & mptsX & "&y3=" & mptsY & "&p=" & examp
+        retour = "http://banners.example/l.php?l=" & Uri.EscapeDataString(Pseudo) & "&i=" & numID & "&c=" & mlogF & "&c2=" & mposF & "&c3=" & mptsF & "&x=" & mlogX & "&y=" & mlogY & "&x2=" & mposX & "&y2=" & mposY & "&x3=" & mptsX & "&y3=" & mptsY & "&p=" & numPolice
 
         Return retour
     End Function
