@@ -68,7 +68,7 @@ Public Class Choixlang
         papa.Enabled = True
     End Sub
     Private Sub cmdvalide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvalide.Click
-        Dim lan As Object = New Lang(Cbxlang.SelectedItem & ".ini")
+        Dim lan As New Lang(Cbxlang.SelectedItem & ".ini")
         lan.ChargeMainFrom(papa)
         papa.Enabled = True
         papa.setlang(lan)

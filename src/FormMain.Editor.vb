@@ -486,7 +486,6 @@ errgrande:
     Private Sub suppfile()
         On Error Resume Next
         picImg.Image.Dispose()
-        On Error Resume Next
         Kill(Application.StartupPath & "\tmp.jpg")
     End Sub
 
@@ -496,7 +495,7 @@ errgrande:
         Dim lecteur As Xml.XmlTextReader
         Dim i As Short
 
-        DlgOpen.Filter = ("(Sign'O'Matic File)*.som|*.som")
+        DlgOpen.Filter = "(Sign'O'Matic File)*.som|*.som"
         selBoutton = DlgOpen.ShowDialog()
         If selBoutton = System.Windows.Forms.DialogResult.OK Then
             lecteur = New Xml.XmlTextReader(DlgOpen.FileName)

@@ -7,10 +7,6 @@ Imports System.Xml
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-#Region " Code généré par le Concepteur Windows Form "
-
-#End Region
-
 #Region "Menu"
 
     Private Sub menuSauv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSauv.Click
@@ -98,9 +94,7 @@ Partial Public Class FormMain
         Dim vue As New frmWeb
         vue.Show()
 
-        Dim lien As String = makeLink()
-
-        vue.setPage((lien))
+        vue.setPage(makeLink())
 
         vue.Setpapa(Me)
         Me.Enabled = False

@@ -19,11 +19,10 @@ Module ModINI
 
         Try
 
-            Dim ret As Integer
             Dim value As New StringBuilder(MAX_ENTRY)
-            ' A missing file, section or key copies Defaut into the buffer. The Ansi declaration
-            ' converts text through the system code page.
-            ret = GetPrivateProfileString(Entete, Variable, Defaut, value, MAX_ENTRY, fichier)
+            ' A missing file, section or key copies Defaut into the buffer. Text goes through the
+            ' system code page.
+            GetPrivateProfileString(Entete, Variable, Defaut, value, MAX_ENTRY, fichier)
             retour = value.ToString
 
         Catch
@@ -35,7 +34,7 @@ Module ModINI
 
     End Function
 
-    Function EcrireINI(ByVal Entete As String, ByVal Variable As String, ByVal Valeur As String, ByVal fichier As String)
+    Sub EcrireINI(ByVal Entete As String, ByVal Variable As String, ByVal Valeur As String, ByVal fichier As String)
 
 
         ' This creates the file, section or key when absent. Passing Nothing as Valeur deletes the
@@ -43,6 +42,6 @@ Module ModINI
         WritePrivateProfileString(Entete, Variable, Valeur, fichier)
 
 
-    End Function
+    End Sub
 
 End Module
